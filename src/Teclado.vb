@@ -123,7 +123,7 @@ Public Class Teclado
             oSelTec = oSelecBoton
 
             oSelecBoton.BackColor = Color.Blue
-            InsertText(oSelecBoton.Text)
+            InsertText(oSelecBoton.Text.Replace("&&", "&"))
             tmrCol.Enabled = True
         Else
             oSelTec = Nothing
@@ -186,7 +186,7 @@ Public Class Teclado
             Else
                 cursorIndex = cursorIndex + 1
             End If
-        Else
+        ElseIf Not String.IsNullOrEmpty(sKey) Then
             cursorIndex = cursorIndex + 1
         End If
 
