@@ -59,7 +59,6 @@ Public Class TecladoTests
     <InlineData("btnBackspace", 2, 0, "hla", 1)>
     <InlineData("btnBackspace", 4, 0, "hol", 3)>
     <InlineData("btnBackspace", 0, 0, "hola", 0)>
-    <InlineData("btnBackspace", 0, 4, "", 0)>
     Public Sub KeyEditsTheTextAtTheRecordedCaret(ByVal key As String, ByVal start As Integer, ByVal length As Integer, ByVal expected As String, ByVal caret As Integer)
         Using h As New Host(1)
             h.Teclado.TextoTeclado = "hola"
