@@ -5,8 +5,9 @@ Public Class Teclado
     Private oSelTec As Button
     Private iTipTecla As Integer
     ''' <summary>
-    ''' -1 means no caret position has been recorded yet. LostFocus stores the caret here, because
-    ''' pressing an on-screen key takes focus from TxtDato.
+    ''' -1 means no caret position has been recorded since the text was set, so InsertText takes
+    ''' TxtDato's own. LostFocus stores the caret here, because pressing an on-screen key takes focus
+    ''' from TxtDato.
     ''' </summary>
     Private cursorIndex As Integer = -1
     Private cursorLength As Integer = 0
@@ -92,8 +93,7 @@ Public Class Teclado
         End Get
         Set(ByVal value As String)
             TxtDato.Text = value
-            ' With the whole text selected, the next on-screen key replaces it once focus has left
-            ' TxtDato and the selection was recorded.
+            ' With the whole text selected, the next on-screen key replaces it.
             If bSelectAll Then
                 TxtDato.SelectionStart = 0
                 TxtDato.SelectionLength = TxtDato.Text.Length
@@ -101,6 +101,7 @@ Public Class Teclado
                 TxtDato.SelectionStart = TxtDato.Text.Length
                 TxtDato.SelectionLength = 0
             End If
+            cursorIndex = -1
         End Set
     End Property
 
@@ -149,6 +150,10 @@ Public Class Teclado
     Private Sub InsertText(ByVal sKey As String)
 
         Dim Texto As String = TxtDato.Text
+        If cursorIndex = -1 Then
+            cursorIndex = TxtDato.SelectionStart
+            cursorLength = TxtDato.SelectionLength
+        End If
         If Not String.IsNullOrEmpty(Texto) Then
             ' A selection covering the whole text is replaced by the key, or cleared by backspace.
             ' cursorLength is reset so the next key inserts instead.
@@ -246,9 +251,9 @@ Public Class Teclado
 
     Private Sub TxtDato_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDato.KeyPress
         If iTipTecla = 2 Then 'Solo Numeros
-            ' Marks every non-digit key as handled when decimals are blocked.
+            ' Marks every key but digits and backspace as handled when decimals are blocked.
             If bBloDecimales = True Then
-                If Not Char.IsDigit(e.KeyChar) Then
+                If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) Then
                     e.Handled = True
                 End If
             End If

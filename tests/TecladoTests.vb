@@ -91,13 +91,19 @@ Public Class TecladoTests
         End Using
     End Sub
 
-    ' Keys pressed right after TextoTeclado is set: they go to its end, or replace the whole text.
+    ' Keys pressed right after TextoTeclado is set, also when ENTER took the focus before: they go
+    ' to its end, or replace the whole text.
     <Theory>
-    <InlineData(False, "holaA", "Button42")>
-    <InlineData(True, "&A7", "Button6", "Button42", "Button11")>
-    <InlineData(True, "", "btnBackspace")>
-    Public Sub SettingTheTextPlacesTheCaretOrSelectsAll(ByVal selectAll As Boolean, ByVal expected As String, ByVal ParamArray keys As String())
+    <InlineData(False, False, "holaA", "Button42")>
+    <InlineData(True, False, "&A7", "Button6", "Button42", "Button11")>
+    <InlineData(True, False, "", "btnBackspace")>
+    <InlineData(True, True, "A", "Button42")>
+    Public Sub SettingTheTextPlacesTheCaretOrSelectsAll(ByVal selectAll As Boolean, ByVal enterFirst As Boolean, ByVal expected As String, ByVal ParamArray keys As String())
         Using h As New Host(1, Sub(t) t.bSelectAll = selectAll)
+            If enterFirst Then
+                h.PlaceCaret(0)
+                h.Press("btnEnter")
+            End If
             h.Teclado.TextoTeclado = "hola"
             h.Press(keys)
             Assert.Equal(expected, h.Teclado.TextoTeclado)
@@ -120,7 +126,7 @@ Public Class TecladoTests
     <InlineData(2, False, "12", False, ".", "12.")>
     <InlineData(2, False, "1.2", False, ".", "1.2")>
     <InlineData(2, False, "1.2", True, ".", ".")>
-    <InlineData(2, True, "12", False, vbBack & ".a3", "123")>
+    <InlineData(2, True, "12", False, vbBack & ".a3", "13")>
     <InlineData(1, False, "", False, "a.", "a.")>
     Public Sub TypedKeysPassTheNumericFilter(ByVal layout As Short, ByVal noDecimals As Boolean, ByVal text As String, ByVal selectAll As Boolean, ByVal typed As String, ByVal expected As String)
         Using h As New Host(layout, Sub(t) t.bBloDecimales = noDecimals)
