@@ -253,20 +253,20 @@ Public Class Teclado
         If iTipTecla = 2 Then 'Solo Numeros
             ' Marks every key but digits and backspace as handled when decimals are blocked.
             If bBloDecimales = True Then
-                If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) Then
+                If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then
                     e.Handled = True
                 End If
             End If
             ' Backspace and digits pass. A dot passes only if there is none yet, or if the whole
-            ' text is selected and will be replaced. Setting KeyChar to ChrW(0) drops any other
-            ' key.
-            If Not (e.KeyChar = ChrW(8)) And (e.KeyChar < "0"c Or e.KeyChar > "9"c) Then
+            ' text is selected and will be replaced. Setting KeyChar to ControlChars.NullChar drops any
+            ' other key.
+            If Not (e.KeyChar = ControlChars.Back) And (e.KeyChar < "0"c Or e.KeyChar > "9"c) Then
                 If e.KeyChar = "."c Then
                     If ((TxtDato.Text.IndexOf(".") >= 0) And TxtDato.SelectionLength <> TxtDato.Text.Length) Then
-                        e.KeyChar = ChrW(0)
+                        e.KeyChar = ControlChars.NullChar
                     End If
                 Else
-                    e.KeyChar = ChrW(0)
+                    e.KeyChar = ControlChars.NullChar
                 End If
             End If
         End If
